@@ -34,7 +34,7 @@ Public Class FrmOpzioneTuttoContributivo
         AggiornaData()
     End Sub
 
-    Private Sub CmbDataPensione_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CmbAnnoPensione.SelectedIndexChanged
+    Private Sub CmbAnnoPensione_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CmbAnnoPensione.SelectedIndexChanged
         Dim AnnoPensione As Integer = CInt(CmbAnnoPensione.Text)
         Select Case AnnoPensione
             Case 2020
