@@ -69,8 +69,7 @@ Public Class FrmOpzioneTuttoContributivo
                 End If
         End Select
 
-        Dim data_eta As DateTime = DatiAnagrafe.DataNascita.AddYears(EtaNecessaria)
-        EtiDataEta.Text = data_eta.ToShortDateString
+        EtiDataEta.Text = DatiAnagrafe.DataNascita.AddYears(EtaNecessaria).ToShortDateString
         EtiEtaOpzioneDonna2023.Text = CStr(EtaNecessaria)
     End Sub
 
